@@ -1,18 +1,22 @@
 Public Class Form1
    
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Maximize first, so the sizes read below are those of the maximized window. Layout is
-        ' computed only once, here.
+        ' The maximize may only be applied once the form is shown, after Load: the layout below is
+        ' computed from the current size, and the anchors keep it when the window's size changes.
         Me.WindowState = FormWindowState.Maximized
         WebBrowser1.Width = Me.Width
         ' The browser starts at y=45, just under the header.
         WebBrowser1.Height = Me.Height - 45 
+        WebBrowser1.Anchor = AnchorStyles.Top Or AnchorStyles.Bottom Or AnchorStyles.Left Or AnchorStyles.Right
         ' Centers the notice 140 px above the bottom: a width of 1920 gives 960 - 218.5 = 741.5.
         pnluyari.Location = New Point((Me.Width) / 2 - (pnluyari.Width) / 2, Me.Height - 140)
+        pnluyari.Anchor = AnchorStyles.Bottom
         pnlheader.Width = Me.Width
+        pnlheader.Anchor = AnchorStyles.Top Or AnchorStyles.Left Or AnchorStyles.Right
         ' Fill the clock now, because the timer's first tick is a second away.
         lblzaman.Text = Now().ToString
         lblzaman.Location = New Point(Me.Width - 180, 20)
+        lblzaman.Anchor = AnchorStyles.Top Or AnchorStyles.Right
     End Sub
 
     Private Sub btnanamenu_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnanamenu.Click

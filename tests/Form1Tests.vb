@@ -16,10 +16,14 @@ Public Class Form1Tests
             Dim browser As Control = Find(form, "WebBrowser1")
             Dim uyari As Control = Find(form, "pnluyari")
             Dim zaman As Control = Find(form, "lblzaman")
-            Assert.Equal(New Size(form.Width, form.Height - 45), browser.Size)
-            Assert.Equal(form.Width, Find(form, "pnlheader").Width)
-            Assert.Equal(New Point(CInt(form.Width / 2 - uyari.Width / 2), form.Height - 140), uyari.Location)
-            Assert.Equal(New Point(form.Width - 180, 20), zaman.Location)
+            ' Load's layout, then the same once the window grows after Load, as a later maximize makes it.
+            For Each grow As Integer In New Integer() {0, 200}
+                form.Size = New Size(form.Width + grow, form.Height + grow)
+                Assert.Equal(New Size(form.Width, form.Height - 45), browser.Size)
+                Assert.Equal(form.Width, Find(form, "pnlheader").Width)
+                Assert.Equal(New Point(CInt(form.Width / 2 - uyari.Width / 2), form.Height - 140), uyari.Location)
+                Assert.Equal(New Point(form.Width - 180, 20), zaman.Location)
+            Next
             Assert.InRange(Now - Date.Parse(zaman.Text), TimeSpan.Zero, TimeSpan.FromSeconds(2))
             For Each name As String In New String() {"btnanamenu", "btntamsurum", "btniletisim", "btnwebsitesi", "pnlheader"}
                 Assert.NotNull(Find(form, name).BackgroundImage)
