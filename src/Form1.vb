@@ -9,7 +9,7 @@ Public Class Form1
         WebBrowser1.Height = Me.Height - 45 
         WebBrowser1.Anchor = AnchorStyles.Top Or AnchorStyles.Bottom Or AnchorStyles.Left Or AnchorStyles.Right
         ' Centers the notice 140 px above the bottom: a width of 1920 gives 960 - 218.5 = 741.5.
-        pnluyari.Location = New Point((Me.Width) / 2 - (pnluyari.Width) / 2, Me.Height - 140)
+        pnluyari.Location = New Point(Me.Width / 2 - pnluyari.Width / 2, Me.Height - 140)
         pnluyari.Anchor = AnchorStyles.Bottom
         pnlheader.Width = Me.Width
         pnlheader.Anchor = AnchorStyles.Top Or AnchorStyles.Left Or AnchorStyles.Right
